@@ -1,0 +1,120 @@
+' The tests share the ExportSettings flags, so none may run beside another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Shows the dialog as its caller does and reads the flags and the controls afterwards.
+''' </summary>
+Public Class ExportDialogTests
+
+    Private Shared Sub SetFlags(ByVal f As Integer, ByVal g As Integer, ByVal h As Integer, ByVal i As Integer, ByVal j As Integer)
+        ExportSettings.sf = f
+        ExportSettings.sg = g
+        ExportSettings.sh = h
+        ExportSettings.si = i
+        ExportSettings.sj = j
+    End Sub
+
+    ''' <summary>The two level spinners are private to the dialog.</summary>
+    Private Shared Function Spinner(ByVal dialog As ExportDialog, ByVal name As String) As NumericUpDown
+        Return CType(GetType(ExportDialog).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog, Nothing), NumericUpDown)
+    End Function
+
+    ' J1: Load shows the stored choice.
+
+    <Fact>
+    Public Sub LoadChecksDefaultOptionAndDisablesLevels()
+        SetFlags(1, 0, 1, 3, 5)
+        Using dialog As New ExportDialog()
+            dialog.Show()
+            Assert.True(dialog.DefaultRadio.Checked)
+            Assert.False(dialog.SeparateFileRadio.Checked)
+            Assert.False(dialog.rb_exportsomepages.Checked)
+            Assert.False(dialog.LevelCountGroupBox.Enabled)
+            Assert.Equal(0, ExportSettings.sh)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadChecksRangeOptionAndPutsLevelsIntoSpinners()
+        SetFlags(0, 0, 1, 3, 5)
+        Using dialog As New ExportDialog()
+            dialog.Show()
+            Assert.True(dialog.rb_exportsomepages.Checked)
+            Assert.False(dialog.DefaultRadio.Checked)
+            Assert.True(dialog.LevelCountGroupBox.Enabled)
+            Assert.Equal(3D, Spinner(dialog, "levelCountf").Value)
+            Assert.Equal(5D, Spinner(dialog, "levelcountt").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadTakesFirstFlagThatIsOneAndChecksNothingWithoutOne()
+        SetFlags(0, 1, 1, 3, 5)
+        Using dialog As New ExportDialog()
+            dialog.Show()
+            Assert.True(dialog.SeparateFileRadio.Checked)
+            Assert.False(dialog.rb_exportsomepages.Checked)
+            Assert.Equal(0, ExportSettings.sh)
+        End Using
+        SetFlags(0, 0, 0, 3, 5)
+        Using dialog As New ExportDialog()
+            dialog.Show()
+            Assert.False(dialog.DefaultRadio.Checked Or dialog.SeparateFileRadio.Checked Or dialog.rb_exportsomepages.Checked)
+        End Using
+    End Sub
+
+    ' J2: checking one option unchecks the others and writes the mode flags at once.
+
+    <Fact>
+    Public Sub CheckingAnOptionUnchecksTheOthersAndWritesFlags()
+        SetFlags(1, 0, 0, 1, 2)
+        Using dialog As New ExportDialog()
+            dialog.Show()
+            dialog.rb_exportsomepages.Checked = True
+            Assert.False(dialog.DefaultRadio.Checked)
+            Assert.True(dialog.LevelCountGroupBox.Enabled)
+            Assert.Equal({0, 0, 1}, {ExportSettings.sf, ExportSettings.sg, ExportSettings.sh})
+            dialog.SeparateFileRadio.Checked = True
+            Assert.False(dialog.rb_exportsomepages.Checked)
+            Assert.False(dialog.LevelCountGroupBox.Enabled)
+            Assert.Equal({0, 1, 0}, {ExportSettings.sf, ExportSettings.sg, ExportSettings.sh})
+            dialog.DefaultRadio.Checked = True
+            Assert.False(dialog.SeparateFileRadio.Checked)
+            Assert.Equal({1, 0, 0}, {ExportSettings.sf, ExportSettings.sg, ExportSettings.sh})
+        End Using
+    End Sub
+
+    ' J3: OK stores the mode and, for a range, its levels; Cancel stores no level.
+
+    <Fact>
+    Public Sub OkStoresRangeLevels()
+        SetFlags(1, 0, 0, 1, 2)
+        Using dialog As New ExportDialog()
+            dialog.Show()
+            dialog.rb_exportsomepages.Checked = True
+            Spinner(dialog, "levelCountf").Value = 3
+            Spinner(dialog, "levelcountt").Value = 5
+            dialog.btn_ok.PerformClick()
+            Assert.Equal(DialogResult.OK, dialog.DialogResult)
+            Assert.Equal({0, 0, 1, 3, 5}, {ExportSettings.sf, ExportSettings.sg, ExportSettings.sh, ExportSettings.si, ExportSettings.sj})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OnlyOkInRangeModeStoresLevels()
+        SetFlags(1, 0, 0, 1, 2)
+        Using dialog As New ExportDialog()
+            dialog.Show()
+            dialog.rb_exportsomepages.Checked = True
+            Spinner(dialog, "levelCountf").Value = 3
+            Spinner(dialog, "levelcountt").Value = 5
+            dialog.CancelButton.PerformClick()
+            Assert.Equal(DialogResult.Cancel, dialog.DialogResult)
+            Assert.Equal({1, 2}, {ExportSettings.si, ExportSettings.sj})
+            dialog.DefaultRadio.Checked = True
+            dialog.btn_ok.PerformClick()
+            Assert.Equal({1, 0, 0, 1, 2}, {ExportSettings.sf, ExportSettings.sg, ExportSettings.sh, ExportSettings.si, ExportSettings.sj})
+        End Using
+    End Sub
+
+End Class
