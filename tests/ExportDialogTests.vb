@@ -19,6 +19,17 @@ Public Class ExportDialogTests
         Return CType(GetType(ExportDialog).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog, Nothing), NumericUpDown)
     End Function
 
+    ''' <summary>Shows the dialog in the default mode, then chooses the range 3 to 5 without storing it.</summary>
+    Private Shared Function ShowWithRangeChosen() As ExportDialog
+        SetFlags(1, 0, 0, 1, 2)
+        Dim dialog As New ExportDialog()
+        dialog.Show()
+        dialog.rb_exportsomepages.Checked = True
+        Spinner(dialog, "levelCountf").Value = 3
+        Spinner(dialog, "levelcountt").Value = 5
+        Return dialog
+    End Function
+
     ' J1: Load shows the stored choice.
 
     <Fact>
@@ -88,12 +99,7 @@ Public Class ExportDialogTests
 
     <Fact>
     Public Sub OkStoresRangeLevels()
-        SetFlags(1, 0, 0, 1, 2)
-        Using dialog As New ExportDialog()
-            dialog.Show()
-            dialog.rb_exportsomepages.Checked = True
-            Spinner(dialog, "levelCountf").Value = 3
-            Spinner(dialog, "levelcountt").Value = 5
+        Using dialog As ExportDialog = ShowWithRangeChosen()
             dialog.btn_ok.PerformClick()
             Assert.Equal(DialogResult.OK, dialog.DialogResult)
             Assert.Equal({0, 0, 1, 3, 5}, {ExportSettings.sf, ExportSettings.sg, ExportSettings.sh, ExportSettings.si, ExportSettings.sj})
@@ -102,12 +108,7 @@ Public Class ExportDialogTests
 
     <Fact>
     Public Sub OnlyOkInRangeModeStoresLevels()
-        SetFlags(1, 0, 0, 1, 2)
-        Using dialog As New ExportDialog()
-            dialog.Show()
-            dialog.rb_exportsomepages.Checked = True
-            Spinner(dialog, "levelCountf").Value = 3
-            Spinner(dialog, "levelcountt").Value = 5
+        Using dialog As ExportDialog = ShowWithRangeChosen()
             dialog.CancelButton.PerformClick()
             Assert.Equal(DialogResult.Cancel, dialog.DialogResult)
             Assert.Equal({1, 2}, {ExportSettings.si, ExportSettings.sj})
