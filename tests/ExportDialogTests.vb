@@ -6,13 +6,17 @@
 ''' </summary>
 Public Class ExportDialogTests
 
-    Private Shared Sub SetFlags(ByVal f As Integer, ByVal g As Integer, ByVal h As Integer, ByVal i As Integer, ByVal j As Integer)
+    ''' <summary>Stores the flags, then shows a new dialog, so that its Load runs on them.</summary>
+    Private Shared Function ShowWithFlags(ByVal f As Integer, ByVal g As Integer, ByVal h As Integer, ByVal i As Integer, ByVal j As Integer) As ExportDialog
         ExportSettings.sf = f
         ExportSettings.sg = g
         ExportSettings.sh = h
         ExportSettings.si = i
         ExportSettings.sj = j
-    End Sub
+        Dim dialog As New ExportDialog()
+        dialog.Show()
+        Return dialog
+    End Function
 
     ''' <summary>The two level spinners are private to the dialog.</summary>
     Private Shared Function Spinner(ByVal dialog As ExportDialog, ByVal name As String) As NumericUpDown
@@ -21,9 +25,7 @@ Public Class ExportDialogTests
 
     ''' <summary>Shows the dialog in the default mode, then chooses the range 3 to 5 without storing it.</summary>
     Private Shared Function ShowWithRangeChosen() As ExportDialog
-        SetFlags(1, 0, 0, 1, 2)
-        Dim dialog As New ExportDialog()
-        dialog.Show()
+        Dim dialog As ExportDialog = ShowWithFlags(1, 0, 0, 1, 2)
         dialog.rb_exportsomepages.Checked = True
         Spinner(dialog, "levelCountf").Value = 3
         Spinner(dialog, "levelcountt").Value = 5
@@ -34,9 +36,7 @@ Public Class ExportDialogTests
 
     <Fact>
     Public Sub LoadChecksDefaultOptionAndDisablesLevels()
-        SetFlags(1, 0, 1, 3, 5)
-        Using dialog As New ExportDialog()
-            dialog.Show()
+        Using dialog As ExportDialog = ShowWithFlags(1, 0, 1, 3, 5)
             Assert.True(dialog.DefaultRadio.Checked)
             Assert.False(dialog.SeparateFileRadio.Checked)
             Assert.False(dialog.rb_exportsomepages.Checked)
@@ -47,9 +47,7 @@ Public Class ExportDialogTests
 
     <Fact>
     Public Sub LoadChecksRangeOptionAndPutsLevelsIntoSpinners()
-        SetFlags(0, 0, 1, 3, 5)
-        Using dialog As New ExportDialog()
-            dialog.Show()
+        Using dialog As ExportDialog = ShowWithFlags(0, 0, 1, 3, 5)
             Assert.True(dialog.rb_exportsomepages.Checked)
             Assert.False(dialog.DefaultRadio.Checked)
             Assert.True(dialog.LevelCountGroupBox.Enabled)
@@ -60,16 +58,12 @@ Public Class ExportDialogTests
 
     <Fact>
     Public Sub LoadTakesFirstFlagThatIsOneAndChecksNothingWithoutOne()
-        SetFlags(0, 1, 1, 3, 5)
-        Using dialog As New ExportDialog()
-            dialog.Show()
+        Using dialog As ExportDialog = ShowWithFlags(0, 1, 1, 3, 5)
             Assert.True(dialog.SeparateFileRadio.Checked)
             Assert.False(dialog.rb_exportsomepages.Checked)
             Assert.Equal(0, ExportSettings.sh)
         End Using
-        SetFlags(0, 0, 0, 3, 5)
-        Using dialog As New ExportDialog()
-            dialog.Show()
+        Using dialog As ExportDialog = ShowWithFlags(0, 0, 0, 3, 5)
             Assert.False(dialog.DefaultRadio.Checked Or dialog.SeparateFileRadio.Checked Or dialog.rb_exportsomepages.Checked)
         End Using
     End Sub
@@ -78,9 +72,7 @@ Public Class ExportDialogTests
 
     <Fact>
     Public Sub CheckingAnOptionUnchecksTheOthersAndWritesFlags()
-        SetFlags(1, 0, 0, 1, 2)
-        Using dialog As New ExportDialog()
-            dialog.Show()
+        Using dialog As ExportDialog = ShowWithFlags(1, 0, 0, 1, 2)
             dialog.rb_exportsomepages.Checked = True
             Assert.False(dialog.DefaultRadio.Checked)
             Assert.True(dialog.LevelCountGroupBox.Enabled)
