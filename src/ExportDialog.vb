@@ -10,8 +10,9 @@ Public Class ExportDialog
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub ExportMydecide(ByVal confFileobj As Object, ByVal e As System.EventArgs) Handles btn_ok.Click
-        ' The radio handlers have already written the mode flags, even if the dialog is later
-        ' cancelled. Only this OK handler stores the first and last level.
+        ' The radio handlers have already written the mode flags; if the dialog is cancelled,
+        ' restoreModes puts back those it opened with. Only this OK handler stores the first and
+        ' last level.
         If DefaultRadio.Checked = True Then
             ExportSettings.sf = 1
             ExportSettings.sg = 0
@@ -90,6 +91,7 @@ Public Class ExportDialog
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub dealResult(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        openedModes = New Integer() {ExportSettings.sf, ExportSettings.sg, ExportSettings.sh}
         ' Flags are tested in this order, so the first flag set to 1 wins. If none is 1, no option
         ' is checked.
         If ExportSettings.sf = 1 Then
@@ -105,6 +107,26 @@ Public Class ExportDialog
             Me.levelcountt.Value = ExportSettings.sj
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' 打开时的导出方式,取消时由restoreModes还原
+    ''' </summary>
+    ''' <remarks></remarks>
+    Private openedModes As Integer()
+
+    ''' <summary>
+    ''' 未按确定而关闭时,还原打开时的导出方式
+    ''' </summary>
+    ''' <param name="sender"></param>
+    ''' <param name="e"></param>
+    ''' <remarks></remarks>
+    Private Sub restoreModes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+        If Me.DialogResult <> System.Windows.Forms.DialogResult.OK Then
+            ExportSettings.sf = openedModes(0)
+            ExportSettings.sg = openedModes(1)
+            ExportSettings.sh = openedModes(2)
+        End If
     End Sub
 
 End Class

@@ -87,7 +87,7 @@ Public Class ExportDialogTests
         End Using
     End Sub
 
-    ' J3: OK stores the mode and, for a range, its levels; Cancel stores no level.
+    ' J3: OK stores the mode and, for a range, its levels; Cancel puts back the mode it opened with.
 
     <Fact>
     Public Sub OkStoresRangeLevels()
@@ -99,11 +99,14 @@ Public Class ExportDialogTests
     End Sub
 
     <Fact>
-    Public Sub OnlyOkInRangeModeStoresLevels()
+    Public Sub CancelPutsBackModeAndOnlyOkInRangeModeStoresLevels()
         Using dialog As ExportDialog = ShowWithRangeChosen()
             dialog.CancelButton.PerformClick()
+            dialog.Close()
             Assert.Equal(DialogResult.Cancel, dialog.DialogResult)
-            Assert.Equal({1, 2}, {ExportSettings.si, ExportSettings.sj})
+            Assert.Equal({1, 0, 0, 1, 2}, {ExportSettings.sf, ExportSettings.sg, ExportSettings.sh, ExportSettings.si, ExportSettings.sj})
+        End Using
+        Using dialog As ExportDialog = ShowWithRangeChosen()
             dialog.DefaultRadio.Checked = True
             dialog.btn_ok.PerformClick()
             Assert.Equal({1, 0, 0, 1, 2}, {ExportSettings.sf, ExportSettings.sg, ExportSettings.sh, ExportSettings.si, ExportSettings.sj})
