@@ -26,8 +26,8 @@ Partial Class ExportDialog
         Me.CancelButton = New System.Windows.Forms.Button()
         Me.PageRangeGroupBox = New System.Windows.Forms.GroupBox()
         Me.LevelCountGroupBox = New System.Windows.Forms.GroupBox()
-        Me.levelcountt = New System.Windows.Forms.NumericUpDown()
-        Me.levelCountf = New System.Windows.Forms.NumericUpDown()
+        Me.levelCountTo = New System.Windows.Forms.NumericUpDown()
+        Me.levelCountFrom = New System.Windows.Forms.NumericUpDown()
         Me.OfLabel = New System.Windows.Forms.Label()
         Me.FirstLevelLabel = New System.Windows.Forms.Label()
         Me.rb_exportsomepages = New System.Windows.Forms.RadioButton()
@@ -39,8 +39,8 @@ Partial Class ExportDialog
         Me.MainPanel.SuspendLayout()
         Me.PageRangeGroupBox.SuspendLayout()
         Me.LevelCountGroupBox.SuspendLayout()
-        CType(Me.levelcountt, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.levelCountf, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.levelCountTo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.levelCountFrom, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.DefaultGroupBox.SuspendLayout()
         Me.SeparateFileGroupBox.SuspendLayout()
         Me.SuspendLayout()
@@ -86,8 +86,8 @@ Partial Class ExportDialog
         '
         'LevelCountGroupBox
         '
-        Me.LevelCountGroupBox.Controls.Add(Me.levelcountt)
-        Me.LevelCountGroupBox.Controls.Add(Me.levelCountf)
+        Me.LevelCountGroupBox.Controls.Add(Me.levelCountTo)
+        Me.LevelCountGroupBox.Controls.Add(Me.levelCountFrom)
         Me.LevelCountGroupBox.Controls.Add(Me.OfLabel)
         Me.LevelCountGroupBox.Controls.Add(Me.FirstLevelLabel)
         Me.LevelCountGroupBox.Location = New System.Drawing.Point(29, 32)
@@ -96,29 +96,29 @@ Partial Class ExportDialog
         Me.LevelCountGroupBox.TabIndex = 3
         Me.LevelCountGroupBox.TabStop = False
         '
-        'levelcountt
+        'levelCountTo
         '
-        Me.levelcountt.BackColor = System.Drawing.Color.White
-        Me.levelcountt.Location = New System.Drawing.Point(223, 20)
-        Me.levelcountt.Margin = New System.Windows.Forms.Padding(3, 3, 3, 4)
-        Me.levelcountt.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.levelcountt.Name = Global.Localization.StringPool.GetString377()
-        Me.levelcountt.ReadOnly = True
-        Me.levelcountt.Size = New System.Drawing.Size(48, 24)
-        Me.levelcountt.TabIndex = 8
-        Me.levelcountt.Value = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.levelCountTo.BackColor = System.Drawing.Color.White
+        Me.levelCountTo.Location = New System.Drawing.Point(223, 20)
+        Me.levelCountTo.Margin = New System.Windows.Forms.Padding(3, 3, 3, 4)
+        Me.levelCountTo.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.levelCountTo.Name = Global.Localization.StringPool.GetString377()
+        Me.levelCountTo.ReadOnly = True
+        Me.levelCountTo.Size = New System.Drawing.Size(48, 24)
+        Me.levelCountTo.TabIndex = 8
+        Me.levelCountTo.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
-        'levelCountf
+        'levelCountFrom
         '
-        Me.levelCountf.BackColor = System.Drawing.Color.White
-        Me.levelCountf.Location = New System.Drawing.Point(137, 20)
-        Me.levelCountf.Margin = New System.Windows.Forms.Padding(3, 3, 3, 4)
-        Me.levelCountf.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.levelCountf.Name = Global.Localization.StringPool.GetString378()
-        Me.levelCountf.ReadOnly = True
-        Me.levelCountf.Size = New System.Drawing.Size(48, 24)
-        Me.levelCountf.TabIndex = 8
-        Me.levelCountf.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.levelCountFrom.BackColor = System.Drawing.Color.White
+        Me.levelCountFrom.Location = New System.Drawing.Point(137, 20)
+        Me.levelCountFrom.Margin = New System.Windows.Forms.Padding(3, 3, 3, 4)
+        Me.levelCountFrom.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.levelCountFrom.Name = Global.Localization.StringPool.GetString378()
+        Me.levelCountFrom.ReadOnly = True
+        Me.levelCountFrom.Size = New System.Drawing.Size(48, 24)
+        Me.levelCountFrom.TabIndex = 8
+        Me.levelCountFrom.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'OfLabel
         '
@@ -230,8 +230,8 @@ Partial Class ExportDialog
         Me.PageRangeGroupBox.PerformLayout()
         Me.LevelCountGroupBox.ResumeLayout(False)
         Me.LevelCountGroupBox.PerformLayout()
-        CType(Me.levelcountt, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.levelCountf, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.levelCountTo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.levelCountFrom, System.ComponentModel.ISupportInitialize).EndInit()
         Me.DefaultGroupBox.ResumeLayout(False)
         Me.DefaultGroupBox.PerformLayout()
         Me.SeparateFileGroupBox.ResumeLayout(False)
@@ -243,8 +243,8 @@ Partial Class ExportDialog
     Friend WithEvents CancelButton As System.Windows.Forms.Button
     Friend WithEvents PageRangeGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents LevelCountGroupBox As System.Windows.Forms.GroupBox
-    Private WithEvents levelcountt As System.Windows.Forms.NumericUpDown
-    Private WithEvents levelCountf As System.Windows.Forms.NumericUpDown
+    Private WithEvents levelCountTo As System.Windows.Forms.NumericUpDown
+    Private WithEvents levelCountFrom As System.Windows.Forms.NumericUpDown
     Friend WithEvents OfLabel As System.Windows.Forms.Label
     Friend WithEvents FirstLevelLabel As System.Windows.Forms.Label
     Friend WithEvents rb_exportsomepages As System.Windows.Forms.RadioButton

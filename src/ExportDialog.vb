@@ -25,8 +25,8 @@ Public Class ExportDialog
             ExportSettings.sh = 1
             ExportSettings.sg = 0
             ExportSettings.sf = 0
-            ExportSettings.si = Convert.ToInt32(levelCountf.Value) '获取从第几页提取那些页面
-            ExportSettings.sj = Convert.ToInt32(levelcountt.Value)  '获取提取到那里结束
+            ExportSettings.si = Convert.ToInt32(levelCountFrom.Value) '获取从第几页提取那些页面
+            ExportSettings.sj = Convert.ToInt32(levelCountTo.Value)  '获取提取到那里结束
         End If
 
     End Sub
@@ -103,8 +103,8 @@ Public Class ExportDialog
             rb_exportsomepages.Checked = True
             ' Value must lie between the spinner's Minimum of 1 and its default Maximum of 100,
             ' otherwise the assignment throws.
-            Me.levelCountf.Value = ExportSettings.si
-            Me.levelcountt.Value = ExportSettings.sj
+            Me.levelCountFrom.Value = ExportSettings.si
+            Me.levelCountTo.Value = ExportSettings.sj
         End If
 
     End Sub

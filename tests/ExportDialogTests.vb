@@ -27,8 +27,8 @@ Public Class ExportDialogTests
     Private Shared Function ShowWithRangeChosen() As ExportDialog
         Dim dialog As ExportDialog = ShowWithFlags(1, 0, 0, 1, 2)
         dialog.rb_exportsomepages.Checked = True
-        Spinner(dialog, "levelCountf").Value = 3
-        Spinner(dialog, "levelcountt").Value = 5
+        Spinner(dialog, "levelCountFrom").Value = 3
+        Spinner(dialog, "levelCountTo").Value = 5
         Return dialog
     End Function
 
@@ -51,8 +51,8 @@ Public Class ExportDialogTests
             Assert.True(dialog.rb_exportsomepages.Checked)
             Assert.False(dialog.DefaultRadio.Checked)
             Assert.True(dialog.LevelCountGroupBox.Enabled)
-            Assert.Equal(3D, Spinner(dialog, "levelCountf").Value)
-            Assert.Equal(5D, Spinner(dialog, "levelcountt").Value)
+            Assert.Equal(3D, Spinner(dialog, "levelCountFrom").Value)
+            Assert.Equal(5D, Spinner(dialog, "levelCountTo").Value)
         End Using
     End Sub
 
