@@ -6,12 +6,12 @@ Public Class ExportDialog
     ''' <summary>
     ''' 得到设置界面的选区,决定导出的方式,采用对象映射原则
     ''' </summary>
-    ''' <param name="confFileobj"></param>
+    ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ExportMydecide(ByVal confFileobj As Object, ByVal e As System.EventArgs) Handles btn_ok.Click
+    Private Sub StoreChoice(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_ok.Click
         ' The radio handlers have already written the mode flags; if the dialog is cancelled,
-        ' restoreModes puts back those it opened with. Only this OK handler stores the first and
+        ' RestoreModes puts back those it opened with. Only this OK handler stores the first and
         ' last level.
         If DefaultRadio.Checked = True Then
             ExportSettings.sf = 1
@@ -37,7 +37,7 @@ Public Class ExportDialog
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub OnCheckOne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DefaultRadio.CheckedChanged
+    Private Sub OnDefaultChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DefaultRadio.CheckedChanged
         If DefaultRadio.Checked = True Then
             ' Each radio sits in its own group box, so Windows Forms does not uncheck the others
             ' automatically; it is done here.
@@ -56,7 +56,7 @@ Public Class ExportDialog
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub OnCheckTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeparateFileRadio.CheckedChanged
+    Private Sub OnSeparateFileChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeparateFileRadio.CheckedChanged
         If SeparateFileRadio.Checked = True Then
             DefaultRadio.Checked = False
             rb_exportsomepages.Checked = False
@@ -73,7 +73,7 @@ Public Class ExportDialog
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub OnCheckThree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb_exportsomepages.CheckedChanged
+    Private Sub OnExportSomePagesChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb_exportsomepages.CheckedChanged
         If rb_exportsomepages.Checked = True Then
             DefaultRadio.Checked = False
             SeparateFileRadio.Checked = False
@@ -90,7 +90,7 @@ Public Class ExportDialog
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub dealResult(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub ShowStoredChoice(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         openedModes = New Integer() {ExportSettings.sf, ExportSettings.sg, ExportSettings.sh}
         ' Flags are tested in this order, so the first flag set to 1 wins. If none is 1, no option
         ' is checked.
@@ -99,7 +99,7 @@ Public Class ExportDialog
         ElseIf ExportSettings.sg = 1 Then
             SeparateFileRadio.Checked = True
         ElseIf ExportSettings.sh = 1 Then
-            ' Checking this radio runs OnCheckThree, which enables the level group box.
+            ' Checking this radio runs OnExportSomePagesChecked, which enables the level group box.
             rb_exportsomepages.Checked = True
             ' Value must lie between the spinner's Minimum of 1 and its default Maximum of 100,
             ' otherwise the assignment throws.
@@ -110,7 +110,7 @@ Public Class ExportDialog
     End Sub
 
     ''' <summary>
-    ''' 打开时的导出方式,取消时由restoreModes还原
+    ''' 打开时的导出方式,取消时由RestoreModes还原
     ''' </summary>
     ''' <remarks></remarks>
     Private openedModes As Integer()
@@ -121,7 +121,7 @@ Public Class ExportDialog
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub restoreModes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+    Private Sub RestoreModes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosed
         If Me.DialogResult <> System.Windows.Forms.DialogResult.OK Then
             ExportSettings.sf = openedModes(0)
             ExportSettings.sg = openedModes(1)
