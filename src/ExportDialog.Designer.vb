@@ -23,7 +23,7 @@ Partial Class ExportDialog
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.MainPanel = New System.Windows.Forms.Panel()
-        Me.CancelButton = New System.Windows.Forms.Button()
+        Me.btn_cancel = New System.Windows.Forms.Button()
         Me.PageRangeGroupBox = New System.Windows.Forms.GroupBox()
         Me.LevelCountGroupBox = New System.Windows.Forms.GroupBox()
         Me.levelCountTo = New System.Windows.Forms.NumericUpDown()
@@ -47,7 +47,7 @@ Partial Class ExportDialog
         '
         'MainPanel
         '
-        Me.MainPanel.Controls.Add(Me.CancelButton)
+        Me.MainPanel.Controls.Add(Me.btn_cancel)
         Me.MainPanel.Controls.Add(Me.PageRangeGroupBox)
         Me.MainPanel.Controls.Add(Me.DefaultGroupBox)
         Me.MainPanel.Controls.Add(Me.btn_ok)
@@ -58,19 +58,19 @@ Partial Class ExportDialog
         Me.MainPanel.Size = New System.Drawing.Size(343, 279)
         Me.MainPanel.TabIndex = 0
         '
-        'CancelButton
+        'btn_cancel
         '
-        Me.CancelButton.BackColor = System.Drawing.Color.IndianRed
-        Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.CancelButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.CancelButton.Font = New System.Drawing.Font(Global.Localization.StringPool.GetString226(), 12.0!, System.Drawing.FontStyle.Bold)
-        Me.CancelButton.ForeColor = System.Drawing.Color.GhostWhite
-        Me.CancelButton.Location = New System.Drawing.Point(163, 232)
-        Me.CancelButton.Name = Global.Localization.StringPool.GetString375()
-        Me.CancelButton.Size = New System.Drawing.Size(83, 35)
-        Me.CancelButton.TabIndex = 10
-        Me.CancelButton.Text = Global.Localization.StringPool.GetString235()
-        Me.CancelButton.UseVisualStyleBackColor = False
+        Me.btn_cancel.BackColor = System.Drawing.Color.IndianRed
+        Me.btn_cancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btn_cancel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btn_cancel.Font = New System.Drawing.Font(Global.Localization.StringPool.GetString226(), 12.0!, System.Drawing.FontStyle.Bold)
+        Me.btn_cancel.ForeColor = System.Drawing.Color.GhostWhite
+        Me.btn_cancel.Location = New System.Drawing.Point(163, 232)
+        Me.btn_cancel.Name = Global.Localization.StringPool.GetString375()
+        Me.btn_cancel.Size = New System.Drawing.Size(83, 35)
+        Me.btn_cancel.TabIndex = 10
+        Me.btn_cancel.Text = Global.Localization.StringPool.GetString235()
+        Me.btn_cancel.UseVisualStyleBackColor = False
         '
         'PageRangeGroupBox
         '
@@ -240,7 +240,7 @@ Partial Class ExportDialog
 
     End Sub
     Friend WithEvents MainPanel As System.Windows.Forms.Panel
-    Friend WithEvents CancelButton As System.Windows.Forms.Button
+    Friend WithEvents btn_cancel As System.Windows.Forms.Button
     Friend WithEvents PageRangeGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents LevelCountGroupBox As System.Windows.Forms.GroupBox
     Private WithEvents levelCountTo As System.Windows.Forms.NumericUpDown

@@ -101,7 +101,7 @@ Public Class ExportDialogTests
     <Fact>
     Public Sub CancelPutsBackModeAndOnlyOkInRangeModeStoresLevels()
         Using dialog As ExportDialog = ShowWithRangeChosen()
-            dialog.CancelButton.PerformClick()
+            dialog.btn_cancel.PerformClick()
             dialog.Close()
             Assert.Equal(DialogResult.Cancel, dialog.DialogResult)
             Assert.Equal({1, 0, 0, 1, 2}, {ExportSettings.sf, ExportSettings.sg, ExportSettings.sh, ExportSettings.si, ExportSettings.sj})
