@@ -32,7 +32,7 @@ Public Class ExportDialogTests
         Return dialog
     End Function
 
-    ' J1: Load shows the stored choice.
+    ' Load shows the stored choice.
 
     <Fact>
     Public Sub LoadChecksDefaultOptionAndDisablesLevels()
@@ -68,7 +68,7 @@ Public Class ExportDialogTests
         End Using
     End Sub
 
-    ' J2: checking one option unchecks the others and writes the mode flags at once.
+    ' Checking one option unchecks the others and writes the mode flags at once.
 
     <Fact>
     Public Sub CheckingAnOptionUnchecksTheOthersAndWritesFlags()
@@ -87,7 +87,7 @@ Public Class ExportDialogTests
         End Using
     End Sub
 
-    ' J3: OK stores the mode and, for a range, its levels; Cancel puts back the mode it opened with.
+    ' OK stores the mode and, for a range, its levels; Cancel puts back the mode it opened with.
 
     <Fact>
     Public Sub OkStoresRangeLevels()
